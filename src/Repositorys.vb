@@ -94,6 +94,7 @@ Public Class Repositorys
                 anz = anz + 1
             End If
         Next
+        MsgBox("Für " & anz & " Repositorys gibt es eine neuere Version.")
 
     End Sub
 

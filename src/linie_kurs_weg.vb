@@ -91,4 +91,11 @@ Public Class linie_kurs_weg
         End If
 
     End Sub
+
+    Private Sub cmd_jetzt_Click(sender As Object, e As EventArgs) Handles cmd_jetzt.Click
+        ' Follows the clock again, as at start.
+        tim_start.Start()
+        cmd_jetzt.BackColor = Color.Gray
+        cmd_jetzt.Enabled = False
+    End Sub
 End Class

@@ -20,7 +20,7 @@ Public Class IbisTests
         Using f1 As Form1 = starten()
             Assert.IsType(Of main_menu)(seite(f1))
             Assert.Equal("Hauptmenü", f1.lbl_title.Text)
-            Assert.Equal(Now.ToString("HH:mm"), f1.lbl_clock.Text)
+            Assert.Equal(f1.time.ToString("HH:mm"), f1.lbl_clock.Text)
             Assert.False(f1.cmd_back.Visible)
         End Using
     End Sub

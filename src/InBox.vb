@@ -27,6 +27,6 @@ Public Class InBox
     End Property
 
     Private Sub cmd_ok_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_ok.Click
-        Close()
+        DialogResult = DialogResult.OK
     End Sub
 End Class

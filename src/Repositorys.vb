@@ -29,7 +29,7 @@ Public Class Repositorys
 
     Private Sub cmd_add_repo_Click(sender As Object, e As EventArgs) Handles cmd_add_repo.Click
         Dim tmp As New InBox("Bitte geben sie die URL des Repositorys ein.", "ELROREX Drucker", False, "")
-        tmp.ShowDialog()
+        If tmp.ShowDialog() <> DialogResult.OK OrElse tmp.txt_input.Text = "" Then Exit Sub
 
         Dim r As New ELROREX.Drucker.Backend.Repository(tmp.txt_input.Text)
         r.save(r.localpath, False)

@@ -15,6 +15,7 @@ Public Class continueduty
             f1.dutyship = Nothing
             f1.load_site(Form1.seiten.LinieKurs, Nothing)
             Me.Dispose()
+            Exit Sub
         End Try
 
         ' Slots past the end of the list stay blank.
@@ -44,6 +45,7 @@ Public Class continueduty
     Private Sub Dutydisplay1_Click(sender As Object, e As EventArgs) Handles Dutydisplay5.clicked, Dutydisplay4.clicked, Dutydisplay3.clicked, Dutydisplay2.clicked, Dutydisplay1.clicked
         Dim sen As Dutydisplay
         sen = sender
+        If sen.lbl_index.Text = "" Then Exit Sub
         ' The label text is taken as a one-based position in dutys.
         f1.actduty = f1.dutyship.dutys(sen.lbl_index.Text - 1)
         Me.Dispose()

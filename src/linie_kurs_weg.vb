@@ -51,6 +51,7 @@ Public Class linie_kurs_weg
     End Sub
 
     Private Sub cmd_fahrt_starten_Click(sender As Object, e As EventArgs) Handles cmd_fahrt_starten.Click
+        If lin Is Nothing Then Exit Sub
         'Gewählter Start ist am nächsten Tag
         If dtp_startzeit.Value.Hour < 12 And f1.time.Hour > 18 Then
             Dim morgen As Date = Now.AddDays(1)

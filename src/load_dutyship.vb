@@ -101,6 +101,7 @@ Public Class load_dutyship
 
     Private Sub Dutydisplay1_Click(sender As Object, e As System.EventArgs) Handles Dutydisplay1.clicked, Dutydisplay2.clicked, Dutydisplay3.clicked, Dutydisplay4.clicked, Dutydisplay5.clicked
         Dim disp As Dutydisplay = sender
+        If disp.lbl_index.Text = "" Then Exit Sub
         f1.dutyship = duty
 
         ' The slot's index text is treated as 1-based, so 1 selects dutys(0).
@@ -109,8 +110,8 @@ Public Class load_dutyship
     End Sub
 
     Private Sub cmd_weiterschalten_Click(sender As Object, e As System.EventArgs) Handles cmd_weiterschalten.Click
-        ' The up arrow moves back to earlier trips, with no lower bound.
-        index -= 1
+        ' The up arrow moves back to earlier trips, down to the first.
+        If index > 0 Then index -= 1
         Try
             Dutydisplay1.refreshWithDuty(duty.dutys(index))
         Catch
@@ -140,7 +141,7 @@ Public Class load_dutyship
 
 
     Private Sub cmd_zurückschalten_Click(sender As Object, e As System.EventArgs) Handles cmd_zurückschalten.Click
-        index += 1
+        If index < duty.dutys.Count - 1 Then index += 1
         Try
             Dutydisplay1.refreshWithDuty(duty.dutys(index))
         Catch

@@ -32,7 +32,7 @@ Public Class radio
         Dim ibox As New InBox("Bitte geben sie den Namen des Radiosenders ein.", "ELROREX Drucker", False, "")
         ' Asks again until the name matches no listed station exactly, case included.
         Do
-            ibox.ShowDialog()
+            If ibox.ShowDialog() <> DialogResult.OK OrElse ibox.eingabe = "" Then Exit Sub
             Dim gefunden As Boolean = False
             For Each i As ListViewItem In lv_radios.Items
                 If i.Text = ibox.eingabe Then
@@ -48,9 +48,8 @@ Public Class radio
                 Exit Do
             End If
         Loop
-        ' The URL is passed on unchecked.
         Dim ibox2 As New InBox("Bitte geben sie die URL des Radiosenders ein.", "ELROREX Drucker", False, "")
-        ibox2.ShowDialog()
+        If ibox2.ShowDialog() <> DialogResult.OK OrElse ibox2.eingabe = "" Then Exit Sub
         Serveraccess.createRadio(ibox.eingabe, ibox2.eingabe)
         load_radios()
     End Sub
@@ -72,9 +71,8 @@ Public Class radio
     Private Sub radio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.load_radios()
         Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_DEFAULT, IntPtr.Zero)
-        ' The label shows one more than the rounded percent, so a volume of 0.5 gives 50 + 1 =
-        ' "51".
-        lbl_volume.Text = Math.Round(Bass.BASS_GetVolume * 100, 0) + 1
+        ' The label shows the rounded percent, so a volume of 0.5 gives "50".
+        lbl_volume.Text = Math.Round(Bass.BASS_GetVolume * 100, 0)
         lbl_now.Text = "Aktueller Sender: " + f1.radio
         ' Any tag lookup failure is ignored, and lbl_title keeps its previous text.
         Try
@@ -104,7 +102,7 @@ Public Class radio
             Case "-"
                 Bass.BASS_SetVolume(Bass.BASS_GetVolume - 0.01)
         End Select
-        lbl_volume.Text = Math.Round(Bass.BASS_GetVolume * 100, 0) + 1
+        lbl_volume.Text = Math.Round(Bass.BASS_GetVolume * 100, 0)
     End Sub
     Private Sub cmd_minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_minus.MouseDown
         vol_dir = "-"

@@ -58,6 +58,9 @@ Public Class IbisTests
             tippen(CType(seite(f1), main_menu).cmd_ibis)
             tippen(CType(seite(f1), ibis_menu).cmd_ibis)
             Dim lkw As linie_kurs_weg = seite(f1)
+            tippen(lkw.cmd_fahrt_starten)
+            Assert.Same(lkw, seite(f1))
+            Assert.Null(f1.line)
             Assert.Equal({"245", "310"}, lkw.cmb_line.Items.Cast(Of String))
             lkw.cmb_line.Text = "245"
             Assert.Equal({"38", "39"}, lkw.cmb_circ.Items.Cast(Of String))
@@ -128,6 +131,8 @@ Public Class IbisTests
             Dim cd As continueduty = seite(f1)
             Assert.Equal("Schicht fortsetzen", f1.lbl_title.Text)
             Assert.Equal({"11:30", "12:00", "13:45", "", ""}, zeiten(cd.Dutydisplay1, cd.Dutydisplay2, cd.Dutydisplay3, cd.Dutydisplay4, cd.Dutydisplay5))
+            tippen(cd.Dutydisplay4.lbl_index)
+            Assert.Same(cd, seite(f1))
             tippen(cd.Dutydisplay3.lbl_index)
             Assert.Equal("13:45", f1.actduty.depart.ToString("HH:mm"))
             Assert.Same(menu, seite(f1))
@@ -163,6 +168,9 @@ Public Class IbisTests
         Using f1 As Form1 = starten()
             Dim ld As load_dutyship = schicht_laden(f1, Today.AddHours(11))
             Assert.Equal({"11:30", "12:00", "13:45", "", ""}, zeiten(ld.Dutydisplay1, ld.Dutydisplay2, ld.Dutydisplay3, ld.Dutydisplay4, ld.Dutydisplay5))
+            tippen(ld.Dutydisplay4.lbl_time)
+            Assert.Same(ld, seite(f1))
+            Assert.Null(f1.dutyship)
             tippen(ld.cmd_zurückschalten)
             Assert.Equal({"12:00", "13:45", ""}, zeiten(ld.Dutydisplay1, ld.Dutydisplay2, ld.Dutydisplay3))
             tippen(ld.cmd_weiterschalten)
@@ -171,7 +179,7 @@ Public Class IbisTests
 
             ld = schicht_laden(f1, Today.AddHours(5))
             tippen(ld.cmd_weiterschalten)
-            Assert.Equal({"", "05:30"}, zeiten(ld.Dutydisplay1, ld.Dutydisplay2))
+            Assert.Equal({"05:30", "06:00"}, zeiten(ld.Dutydisplay1, ld.Dutydisplay2))
         End Using
     End Sub
 

@@ -34,6 +34,14 @@ Public Class RepositoryTests
                 Assert.Equal("Repositorys verwalten", f1.lbl_title.Text)
                 Assert.Empty(r.ListView1.Items)
 
+                beantworten(eingeben(""), Sub(f)
+                                              CType(f, InBox).txt_input.Text = "file://" & veroeffentlicht
+                                              f.Close()
+                                          End Sub)
+                tippen(r.cmd_add_repo)
+                tippen(r.cmd_add_repo)
+                Assert.Empty(r.ListView1.Items)
+
                 beantworten(eingeben("file://" & veroeffentlicht))
                 tippen(r.cmd_add_repo)
                 Assert.Equal({"Nachbar", "Fahrplan des Nachbarn"}, r.ListView1.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))

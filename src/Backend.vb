@@ -21,8 +21,8 @@ Namespace ELROREX.Drucker.Backend
 
         Public Sub New(ByVal source As String)
             Me.source = source
-            For Each zeile As String In Text.Encoding.UTF8.GetString(laden("info.fphrepo")).Split(ChrW(10))
-                Dim teile As String() = zeile.TrimEnd(ChrW(13)).Split({"="c}, 2)
+            For Each zeile As String In Text.Encoding.UTF8.GetString(laden("info.fphrepo")).Split(ControlChars.Lf)
+                Dim teile As String() = zeile.TrimEnd(ControlChars.Cr).Split({"="c}, 2)
                 If teile.Length < 2 Then Continue For
                 Select Case teile(0)
                     Case "name" : name = teile(1)

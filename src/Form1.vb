@@ -122,7 +122,7 @@ Public Class Form1
     End Property
 
     Public Sub add_failure(ByVal text As String, ByVal detail As String)
-        load_site(seiten.AboutSite, If(detail = "", text, text & ChrW(13) & ChrW(10) & detail))
+        load_site(seiten.AboutSite, If(detail = "", text, text & vbCrLf & detail))
     End Sub
 
     ''' <summary>

@@ -29,8 +29,7 @@ Public Class main_menu
         Catch
         End Try
 
-        ' ChrW(13) & ChrW(10) is a CRLF line break in the credits text.
-        f1.load_site(Form1.seiten.AboutSite, "Version " & ELROREX_Drucker_Objekte.ELROREX_Drucker.Funktionen.getVersionNumber() & " vom " & ELROREX_Drucker_Objekte.ELROREX_Drucker.Funktionen.getBuildDate() & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "Programmierung: " & ProgrammierungFRITZ & ChrW(13) & ChrW(10) & "Idee: " & idee & ChrW(13) & ChrW(10) & "Unterstützung: " & programmierung & ChrW(13) & ChrW(10) & "Unterstützung: NutzerD" & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "Dieses Programm verwendet folgendes:" & ChrW(13) & ChrW(10) & "bass.net (un4seen)" & ChrW(13) & ChrW(10) & "MetroSuite von NutzerE (vb-paradise)" & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "Dieses Programm darf nicht in realen Verkehrsunternehmen eingesetzt werden. Das Design dieses Druckers ist möglicherweise Eigentum der IVU Technologie GmbH.")
+        f1.load_site(Form1.seiten.AboutSite, "Version " & ELROREX_Drucker_Objekte.ELROREX_Drucker.Funktionen.getVersionNumber() & " vom " & ELROREX_Drucker_Objekte.ELROREX_Drucker.Funktionen.getBuildDate() & vbCrLf & vbCrLf & "Programmierung: " & ProgrammierungFRITZ & vbCrLf & "Idee: " & idee & vbCrLf & "Unterstützung: " & programmierung & vbCrLf & "Unterstützung: NutzerD" & vbCrLf & vbCrLf & "Dieses Programm verwendet folgendes:" & vbCrLf & "bass.net (un4seen)" & vbCrLf & "MetroSuite von NutzerE (vb-paradise)" & vbCrLf & vbCrLf & "Dieses Programm darf nicht in realen Verkehrsunternehmen eingesetzt werden. Das Design dieses Druckers ist möglicherweise Eigentum der IVU Technologie GmbH.")
     End Sub
 
     Private Sub cmd_settings_Click(sender As System.Object, e As System.EventArgs) Handles cmd_settings.Click

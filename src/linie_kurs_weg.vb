@@ -20,7 +20,7 @@ Public Class linie_kurs_weg
         tim_start.Start()
     End Sub
 
-    Private Sub cmb_line_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_line.TextChanged
+    Private Sub cmb_line_TextChanged(sender As Object, e As EventArgs) Handles cmb_line.TextChanged
 
         ' Alle Kurse der Linie ausgeben
         If (cmb_line.Items.Contains(cmb_line.Text)) Then
@@ -31,7 +31,7 @@ Public Class linie_kurs_weg
         End If
     End Sub
 
-    Private Sub cmb_circ_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_circ.TextChanged
+    Private Sub cmb_circ_TextChanged(sender As Object, e As EventArgs) Handles cmb_circ.TextChanged
         ' Haltestellen ausgeben
         If (cmb_circ.Items.Contains(cmb_circ.Text)) Then
             cmb_start.Items.Clear()

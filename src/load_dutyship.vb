@@ -31,7 +31,7 @@ Public Class load_dutyship
     ''' Handles TextChanged, so typing also triggers it, but a shift loads only when the text
     ''' matches a list entry exactly.
     ''' </summary>
-    Private Sub cmb_dutyship_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmb_dutyship.TextChanged
+    Private Sub cmb_dutyship_TextChanged(sender As System.Object, e As System.EventArgs) Handles cmb_dutyship.TextChanged
         If cmb_dutyship.Items.Contains(cmb_dutyship.Text) Then
             duty = f1.enterprise.getDutyById(cmb_dutyship.Text)
             index = -1

@@ -22,13 +22,13 @@ Public Class radio
         Me.Dispose()
     End Sub
 
-    Private Sub cmd_abort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_start.Click
+    Private Sub cmd_start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_start.Click
         If lv_radios.SelectedItems.Count = 0 Then Exit Sub
         start()
     End Sub
 
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_add_radio.Click
+    Private Sub cmd_add_radio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_add_radio.Click
         Dim ibox As New InBox("Bitte geben sie den Namen des Radiosenders ein.", "ELROREX Drucker", False, "")
         ' Asks again until the name matches no listed station exactly, case included.
         Do
@@ -84,10 +84,10 @@ Public Class radio
         End Try
     End Sub
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_stop.Click
+    Private Sub cmd_stop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_stop.Click
         f1.radio = ""
     End Sub
-    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_plus.MouseDown
+    Private Sub cmd_plus_MouseDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_plus.MouseDown
         vol_dir = "+"
         tim_volume.Start()
     End Sub
@@ -104,7 +104,7 @@ Public Class radio
         End Select
         lbl_volume.Text = Math.Round(Bass.BASS_GetVolume * 100, 0)
     End Sub
-    Private Sub cmd_minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_minus.MouseDown
+    Private Sub cmd_minus_MouseDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_minus.MouseDown
         vol_dir = "-"
         tim_volume.Start()
     End Sub

@@ -78,7 +78,7 @@ Public Class linie_kurs_weg
         ' the timer running.
         aktualisierung = True
         ' Rounds up to the next full minute, e.g. 10:15:42 becomes 10:16:00.
-        dtp_startzeit.Value = f1.time.AddMinutes(1).AddSeconds((f1.time.Second * -1))
+        dtp_startzeit.Value = f1.time.AddMinutes(1).AddSeconds(-f1.time.Second)
 
         aktualisierung = False
     End Sub

@@ -62,8 +62,7 @@ Public Class radio
             Dim lvi As New ListViewItem(i.Column("name"))
             lvi.BackColor = Color.White
             lvi.ForeColor = Color.Black
-            Dim schrift As New Font(lvi.Font.FontFamily.Name, 16)
-            lvi.Font = schrift
+            lvi.Font = New Font(lvi.Font.FontFamily.Name, 16)
             lv_radios.Items.Add(lvi)
         Next
     End Sub
